@@ -1,0 +1,58 @@
+Public Class Form2
+    Private Sub Register_tblBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+     
+    End Sub
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Add the row before setting ID and date, or the bindings would replace that text when
+        ' they move to the new row.
+        Me.Register_tblBindingSource.AddNew()
+        rndString()
+        Reg_dateTextBox.Text = DateTime.Now.ToString("yyy/MM/dd HH:mm:ss")
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+    ''' <summary>
+    ''' Puts ten characters from 36 symbols into Idy_numberTextBox, giving 36^10 possible IDs.
+    ''' Returns no value.
+    ''' </summary>
+    Function rndString()
+        Dim strBuilder As New Text.StringBuilder
+        Dim chars As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ1234567890"
+        Dim rnd As Random = New Random
+        Dim l As Integer = 10
+        For i As Integer = 1 To l
+            Dim tmp As Integer = rnd.Next(0, chars.Length)
+            Dim str As Char = chars.Chars(tmp)
+            strBuilder.Append(str)
+        Next
+        Dim result As String = strBuilder.ToString()
+        Idy_numberTextBox.Text = result
+    End Function
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Idy_numberTextBox.Enabled = True
+        Reg_dateTextBox.Enabled = True
+        ' A field holding only spaces counts as filled.
+        If Full_nameTextBox.Text = "" Or LocationTextBox.Text = "" Or GenderComboBox.Text = "" Then
+            MsgBox("All fields are required")
+        Else
+            Me.Validate()
+            ' Commit the bound edits to the current row so UpdateAll writes them.
+            Me.Register_tblBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.SimulationDataSet)
+            Me.Register_tblBindingSource.AddNew()
+            rndString()
+            Reg_dateTextBox.Text = DateTime.Now.ToString("yyy/MM/dd HH:mm:ss")
+            MsgBox("Record Saved")
+            Idy_numberTextBox.Enabled = False
+            Reg_dateTextBox.Enabled = False
+        End If
+    End Sub
+
+    Private Sub Reg_dateTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reg_dateTextBox.TextChanged
+
+    End Sub
+End Class
