@@ -799,3 +799,214 @@ Public Class simulationDataSet
         End Property
     End Class
 End Class
+
+Namespace simulationDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''The Access database is replaced by SQLite through Mono.Data.Sqlite.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class register_tblTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _connection As Global.Mono.Data.Sqlite.SqliteConnection
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.Mono.Data.Sqlite.SqliteConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.simulation.My.MySettings.Default.simulationConnectionString)
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Function NewCommand(ByVal commandText As String, ByVal ParamArray sourceColumns() As String) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As Global.Mono.Data.Sqlite.SqliteCommand = New Global.Mono.Data.Sqlite.SqliteCommand(commandText, Me.Connection)
+            For Each sourceColumn As String In sourceColumns
+                Dim param As Global.Mono.Data.Sqlite.SqliteParameter = New Global.Mono.Data.Sqlite.SqliteParameter()
+                param.SourceColumn = sourceColumn
+                command.Parameters.Add(param)
+            Next
+            Return command
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "register_tbl"
+            tableMapping.ColumnMappings.Add("ID", "ID")
+            tableMapping.ColumnMappings.Add("idy_number", "idy_number")
+            tableMapping.ColumnMappings.Add("full_name", "full_name")
+            tableMapping.ColumnMappings.Add("gender", "gender")
+            tableMapping.ColumnMappings.Add("location", "location")
+            tableMapping.ColumnMappings.Add("reg_date", "reg_date")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.SelectCommand = Me.NewCommand("SELECT ID, idy_number, full_name, gender, location, reg_date FROM register_tbl WHERE (idy_number = ?)", "idy_number")
+            Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO register_tbl (idy_number, full_name, gender, location, reg_date) VALUES (?, ?, ?, ?, ?)", "idy_number", "full_name", "gender", "location", "reg_date")
+            Me._adapter.UpdateCommand = Me.NewCommand("UPDATE register_tbl SET idy_number = ?, full_name = ?, gender = ?, location = ?, reg_date = ? WHERE (ID = ?)", "idy_number", "full_name", "gender", "location", "reg_date", "ID")
+            Me._adapter.UpdateCommand.Parameters(5).SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM register_tbl WHERE (ID = ?)", "ID")
+            Me._adapter.DeleteCommand.Parameters(0).SourceVersion = Global.System.Data.DataRowVersion.Original
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillBy3(ByVal dataTable As simulationDataSet.register_tblDataTable, ByVal idy_number As String) As Integer
+            If (idy_number Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(idy_number,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _register_tblTableAdapter As register_tblTableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property register_tblTableAdapter() As register_tblTableAdapter
+            Get
+                Return Me._register_tblTableAdapter
+            End Get
+            Set
+                Me._register_tblTableAdapter = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Update all changes to the dataset, in one transaction, in the order UpdateOrder names.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function UpdateAll(ByVal dataSet As simulationDataSet) As Integer
+            If (dataSet Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dataSet")
+            End If
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Dim states() As Global.System.Data.DataViewRowState = New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Deleted}
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                states = New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.ModifiedCurrent, Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.Deleted}
+            End If
+            Dim backupDataSet As Global.System.Data.DataSet = Nothing
+            If Me.BackupDataSetBeforeUpdate Then
+                backupDataSet = dataSet.Copy
+            End If
+            Dim adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter = Me._register_tblTableAdapter.Adapter
+            Dim connection As Global.Mono.Data.Sqlite.SqliteConnection = Me._register_tblTableAdapter.Connection
+            Dim result As Integer = 0
+            connection.Open
+            Dim transaction As Global.Mono.Data.Sqlite.SqliteTransaction = connection.BeginTransaction
+            Try 
+                adapter.InsertCommand.Transaction = transaction
+                adapter.UpdateCommand.Transaction = transaction
+                adapter.DeleteCommand.Transaction = transaction
+                For Each state As Global.System.Data.DataViewRowState In states
+                    Dim rows() As Global.System.Data.DataRow = dataSet.register_tbl.Select(Nothing, Nothing, state)
+                    If (rows.Length > 0) Then
+                        result = (result + Me._register_tblTableAdapter.Update(rows))
+                    End If
+                Next
+                transaction.Commit
+            Catch ex As Global.System.Exception
+                transaction.Rollback
+                If (Not (backupDataSet) Is Nothing) Then
+                    dataSet.Clear
+                    dataSet.Merge(backupDataSet)
+                End If
+                Throw
+            Finally
+                connection.Close
+            End Try
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace

@@ -1,0 +1,19 @@
+Public Class UpdateFormTests
+    <Fact>
+    Public Sub SearchShowsTheRecordAndSaveStoresTheEdit()
+        Dim file As String = NewDatabase({"AAAA111111", "Ann Lee", "Female", "Nairobi", "2026/12/01 10:00:00"},
+                                         {"BBBB222222", "Bob Kim", "Male", "Mombasa", "2026/12/02 11:00:00"})
+        Using form As New frmupdate()
+            form.Show()
+            Type(form, "TextBox1", "BBBB222222")
+            Click(form, "Button2")
+            Assert.Equal({"BBBB222222", "Bob Kim", "Male", "Mombasa", "2026/12/02 11:00:00"},
+                         {"Idy_numberTextBox", "Full_nameTextBox", "GenderComboBox", "LocationTextBox", "Reg_dateTextBox"}.Select(Function(n) Find(Of Control)(form, n).Text))
+
+            Type(form, "LocationTextBox", "Kisumu")
+            Assert.Equal("Update Successfull", Click(form, "Button1"))
+        End Using
+        Assert.Equal({({"AAAA111111", "Ann Lee", "Female", "Nairobi", "2026/12/01 10:00:00"}),
+                      ({"BBBB222222", "Bob Kim", "Male", "Kisumu", "2026/12/02 11:00:00"})}, StoredRows(file))
+    End Sub
+End Class
