@@ -35,15 +35,15 @@ Public Class Form2
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Idy_numberTextBox.Enabled = True
         Reg_dateTextBox.Enabled = True
-        ' A field holding only spaces counts as filled.
-        If Full_nameTextBox.Text = "" Or LocationTextBox.Text = "" Or GenderComboBox.Text = "" Then
+        If Full_nameTextBox.Text.Trim = "" Or LocationTextBox.Text.Trim = "" Or GenderComboBox.Text.Trim = "" Then
             MsgBox("All fields are required")
         Else
-            Me.Validate()
+            Me.ValidateChildren()
             ' Commit the bound edits to the current row so UpdateAll writes them.
             Me.Register_tblBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SimulationDataSet)
             Me.Register_tblBindingSource.AddNew()
+            Me.Register_tblBindingSource.MoveLast()
             rndString()
             Reg_dateTextBox.Text = DateTime.Now.ToString("yyy/MM/dd HH:mm:ss")
             MsgBox("Record Saved")
