@@ -33,11 +33,11 @@ Public Class Form2
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Idy_numberTextBox.Enabled = True
-        Reg_dateTextBox.Enabled = True
         If Full_nameTextBox.Text.Trim = "" Or LocationTextBox.Text.Trim = "" Or GenderComboBox.Text.Trim = "" Then
             MsgBox("All fields are required")
         Else
+            Idy_numberTextBox.Enabled = True
+            Reg_dateTextBox.Enabled = True
             Me.ValidateChildren()
             ' Commit the bound edits to the current row so UpdateAll writes them.
             Me.Register_tblBindingSource.EndEdit()

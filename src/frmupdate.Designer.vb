@@ -212,7 +212,7 @@ Partial Class frmupdate
         '
         'TextBox1
         '
-        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Register_tblBindingSource, "idy_number", True))
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Register_tblBindingSource, "idy_number", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox1.Location = New System.Drawing.Point(207, 73)
         Me.TextBox1.Name = "TextBox1"

@@ -10,6 +10,8 @@ Public Class UpdateFormTests
             Assert.Equal({"BBBB222222", "Bob Kim", "Male", "Mombasa", "2026/12/02 11:00:00"},
                          {"Idy_numberTextBox", "Full_nameTextBox", "GenderComboBox", "LocationTextBox", "Reg_dateTextBox"}.Select(Function(n) Find(Of Control)(form, n).Text))
 
+            ' Typing another ID number in the search box without searching leaves the record's own ID as it was.
+            Type(form, "TextBox1", "AAAA111111")
             Type(form, "LocationTextBox", "Kisumu")
             Assert.Equal("Update Successfull", Click(form, "Button1"))
         End Using
