@@ -16,21 +16,17 @@ Public Class Form2
     End Sub
     ''' <summary>
     ''' Puts ten characters from 36 symbols into Idy_numberTextBox, giving 36^10 possible IDs.
-    ''' Returns no value.
     ''' </summary>
-    Function rndString()
+    Sub rndString()
         Dim strBuilder As New Text.StringBuilder
         Dim chars As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ1234567890"
         Dim rnd As Random = New Random
-        Dim l As Integer = 10
-        For i As Integer = 1 To l
-            Dim tmp As Integer = rnd.Next(0, chars.Length)
-            Dim str As Char = chars.Chars(tmp)
-            strBuilder.Append(str)
+        Dim length As Integer = 10
+        For i As Integer = 1 To length
+            strBuilder.Append(chars.Chars(rnd.Next(0, chars.Length)))
         Next
-        Dim result As String = strBuilder.ToString()
-        Idy_numberTextBox.Text = result
-    End Function
+        Idy_numberTextBox.Text = strBuilder.ToString()
+    End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Full_nameTextBox.Text.Trim = "" Or LocationTextBox.Text.Trim = "" Or GenderComboBox.Text.Trim = "" Then
