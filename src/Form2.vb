@@ -8,7 +8,7 @@ Public Class Form2
         ' they move to the new row.
         Me.Register_tblBindingSource.AddNew()
         rndString()
-        Reg_dateTextBox.Text = DateTime.Now.ToString("yyy/MM/dd HH:mm:ss")
+        Reg_dateTextBox.Text = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -41,7 +41,7 @@ Public Class Form2
             Me.Register_tblBindingSource.AddNew()
             Me.Register_tblBindingSource.MoveLast()
             rndString()
-            Reg_dateTextBox.Text = DateTime.Now.ToString("yyy/MM/dd HH:mm:ss")
+            Reg_dateTextBox.Text = DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
             MsgBox("Record Saved")
             Idy_numberTextBox.Enabled = False
             Reg_dateTextBox.Enabled = False
